@@ -1292,6 +1292,7 @@ Public Class PlayeriNaVB
             ' CZWARNA's Text is bound to the COMBOTXT setting on property change. Writing the
             ' computer name here therefore also stores it in that setting.
             CZWARNA.Text = My.Computer.Name.ToString
+            mainled()
         Catch ex As Exception
             myconnection.close()
         End Try
