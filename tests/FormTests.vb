@@ -19,7 +19,16 @@ Public Class InternetTests
         Dim port As Integer = CType(probe.LocalEndpoint, IPEndPoint).Port
         probe.Stop()
         Site = Process.Start(New ProcessStartInfo("mono", "vendorsite.exe " & port & " """ & folder & """") With {.UseShellExecute = False})
-        Threading.Thread.Sleep(1500)
+        For i As Integer = 1 To 100
+            Try
+                Using client As New WebClient With {.Proxy = Nothing}
+                    client.DownloadString("http://127.0.0.1:" & port & "/")
+                End Using
+                Exit For
+            Catch ex As WebException
+                Threading.Thread.Sleep(100)
+            End Try
+        Next
         WebRequest.DefaultWebProxy = New WebProxy("127.0.0.1", port)
         Main.Show()
         Main.MainkanDariInternetToolStripMenuItem.PerformClick()
