@@ -25,6 +25,7 @@ Namespace DevComponents.DotNetBar
 
         Private Const Pad As Integer = 8
         Private ReadOnly _closer As New Timer
+        Private ReadOnly CaptionFont As Font
         Private _activate As Boolean
 
         Public Property CaptionImage As Image
@@ -43,13 +44,9 @@ Namespace DevComponents.DotNetBar
             BackColor = SystemColors.Info
             ForeColor = SystemColors.InfoText
             AddHandler _closer.Tick, Sub() Close()
+            CaptionFont = New Font(Font, FontStyle.Bold)
         End Sub
 
-        Private ReadOnly Property CaptionFont As Font
-            Get
-                Return New Font(Font, FontStyle.Bold)
-            End Get
-        End Property
 
         ''' <summary>Sizes the balloon to its caption and text.</summary>
         Public Sub AutoResize()
@@ -90,7 +87,10 @@ Namespace DevComponents.DotNetBar
         End Sub
 
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-            If disposing Then _closer.Dispose()
+            If disposing Then
+                _closer.Dispose()
+                CaptionFont.Dispose()
+            End If
             MyBase.Dispose(disposing)
         End Sub
     End Class

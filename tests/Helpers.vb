@@ -97,11 +97,11 @@ Friend Module Helpers
         Dim rows As New List(Of String)
         Dim connection = sonikoneksi.koneksi()
         connection.Open()
-        Dim reader = connection.CreateCommand()
-        reader.CommandText = "select * from tbplaylist"
-        Dim result = reader.ExecuteReader()
-        Do While result.Read()
-            rows.Add(result("path").ToString())
+        Dim command = connection.CreateCommand()
+        command.CommandText = "select * from tbplaylist"
+        Dim reader = command.ExecuteReader()
+        Do While reader.Read()
+            rows.Add(reader("path").ToString())
         Loop
         connection.Close()
         Return rows
