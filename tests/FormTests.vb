@@ -7,7 +7,7 @@ Imports WMPLib
 ''' <summary>Play from URLs, through the vendor site's stand-in reached as the program's proxy.</summary>
 <TestFixture>
 Public Class InternetTests
-    Private Site As Process
+    Private Site As Object
     Private Form As FormInternet
 
     <OneTimeSetUp>
@@ -18,7 +18,7 @@ Public Class InternetTests
         probe.Start()
         Dim port As Integer = CType(probe.LocalEndpoint, IPEndPoint).Port
         probe.Stop()
-        Site = Process.Start(New ProcessStartInfo("mono", "vendorsite.exe " & port & " """ & folder & """") With {.UseShellExecute = False})
+        Site = StartProcess(New ProcessStartInfo("mono", "vendorsite.exe " & port & " """ & folder & """") With {.UseShellExecute = False})
         For i As Integer = 1 To 100
             Try
                 Using client As New WebClient With {.Proxy = Nothing}

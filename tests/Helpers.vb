@@ -56,6 +56,20 @@ Friend Module Helpers
         Raise(target, "OnClick")
     End Sub
 
+    ''' <summary>Starts a process through the framework's Process, which the program's own replacement hides by name.</summary>
+    Friend Function StartProcess(ByVal info As ProcessStartInfo) As Object
+        Return GetType(ProcessStartInfo).Assembly.GetType("System.Diagnostics.Process").GetMethod("Start", {GetType(ProcessStartInfo)}).Invoke(Nothing, {info})
+    End Function
+
+    ''' <summary>Runs a command and returns what it printed.</summary>
+    Friend Function Run(ByVal command As String, ByVal arguments As String) As String
+        Dim p = StartProcess(New ProcessStartInfo(command, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim output As String = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        p.Dispose()
+        Return output.Trim()
+    End Function
+
     ''' <summary>Writes a WAV file of so many seconds, with an ID3v1 tag when a title is given.</summary>
     Friend Function Song(ByVal name As String, ByVal seconds As Integer, Optional ByVal title As String = Nothing, Optional ByVal artist As String = "") As String
         Dim file As String = Path.Combine(Media, name)

@@ -274,7 +274,7 @@ Public Class PlayerTests
 
     <Test>
     Public Sub Exit_EndsTheProgram()
-        Dim program As Process = Process.Start(New ProcessStartInfo("mono", "welveTor.exe") With {.UseShellExecute = False})
+        Dim program = StartProcess(New ProcessStartInfo("mono", "welveTor.exe") With {.UseShellExecute = False})
         Try
             Dim window As String = ""
             For i As Integer = 1 To 100
@@ -292,14 +292,6 @@ Public Class PlayerTests
             If Not program.HasExited Then program.Kill()
         End Try
     End Sub
-
-    Private Function Run(ByVal command As String, ByVal arguments As String) As String
-        Using p As Process = Process.Start(New ProcessStartInfo(command, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            Dim output As String = p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-            Return output.Trim()
-        End Using
-    End Function
 
     <Test>
     Public Sub Settings_OpensFormSettingOnTheSavedSettings()
