@@ -100,7 +100,7 @@ End Class
 Public Class HelpTests
 
     <Test>
-    Public Sub Credits_Scroll_PauseRedWithBalloonOnHover_ResumeOnLeave()
+    Public Sub Credits_Scroll_PauseRedWithBalloonOnHover_ResumeOnLeave_ClickOpensTheVendorsPage()
         Main.Show()
         Main.MatikanHangToolStripMenuItem.PerformClick()
         Dim help As FormHelp = welveTor.My.MyProject.Forms.FormHelp
@@ -120,6 +120,7 @@ Public Class HelpTests
         Raise(help.Label7, "OnMouseLeave")
         Assert.That(help.TCONTRIBUTE.Enabled, [Is].True)
         Assert.That(help.Label7.ForeColor, [Is].EqualTo(Color.Black))
+        Assert.That(Browsed(Sub() Click(help.Label7)), [Is].EqualTo("http://vendor.example/"))
         balloon.Close()
         help.Close()
     End Sub

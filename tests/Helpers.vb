@@ -70,6 +70,29 @@ Friend Module Helpers
         Return output.Trim()
     End Function
 
+    ''' <summary>Runs an action with a recording xdg-open first on PATH; returns the address it was asked to open.</summary>
+    Friend Function Browsed(ByVal action As Action) As String
+        Dim folder As String = Path.Combine(Media, "browser")
+        Dim script As String = Path.Combine(folder, "xdg-open")
+        Dim opened As String = Path.Combine(folder, "opened")
+        Directory.CreateDirectory(folder)
+        IO.File.Delete(opened)
+        IO.File.WriteAllText(script, "#!/bin/sh" & vbLf & "echo ""$1"" > """ & opened & """" & vbLf)
+        Run("chmod", "+x """ & script & """")
+        Dim searched As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", folder & Path.PathSeparator & searched)
+        Try
+            action()
+            For i As Integer = 1 To 100
+                If IO.File.Exists(opened) AndAlso New FileInfo(opened).Length > 0 Then Exit For
+                Pump(50)
+            Next
+            Return If(IO.File.Exists(opened), IO.File.ReadAllText(opened).Trim(), "")
+        Finally
+            Environment.SetEnvironmentVariable("PATH", searched)
+        End Try
+    End Function
+
     ''' <summary>Writes a WAV file of so many seconds, with an ID3v1 tag when a title is given.</summary>
     Friend Function Song(ByVal name As String, ByVal seconds As Integer, Optional ByVal title As String = Nothing, Optional ByVal artist As String = "") As String
         Dim file As String = Path.Combine(Media, name)

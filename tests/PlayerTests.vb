@@ -294,6 +294,11 @@ Public Class PlayerTests
     End Sub
 
     <Test>
+    Public Sub Picture_OpensTheMakersPageInTheBrowser()
+        Assert.That(Browsed(Sub() Click(Main.PictureBox1)), [Is].EqualTo("http://galvizo.example/"))
+    End Sub
+
+    <Test>
     Public Sub Settings_OpensFormSettingOnTheSavedSettings()
         Main.ToolStripSettings.PerformClick()
         Dim form As FormSetting = Application.OpenForms.OfType(Of FormSetting).Single()
