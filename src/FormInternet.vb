@@ -62,13 +62,20 @@ Public Class FormInternet
             objResp = Nothing
             Return True
         Catch ex As Exception
+            ' An HTTP error status comes with a response, which is closed here.
+            Dim wex As WebException = TryCast(ex, WebException)
+            If wex IsNot Nothing AndAlso wex.Response IsNot Nothing Then wex.Response.Close()
             objWebReq = Nothing
             Return False
         End Try
     End Function
 
     Private Sub TPLAY_Click(sender As Object, e As EventArgs) Handles TPLAY.Click
-        If (IsConnectionAvailable() = True) Then
+        ' Stopping needs neither the connection nor a valid address.
+        If TPLAY.Text = "Stop" Then
+            TPLAY.Text = "Play"
+            berhenti()
+        ElseIf (IsConnectionAvailable() = True) Then
             Try
                 ' Rejects the unchanged placeholder text.
                 If (TURL.Text = "Ex: http://vendor.example/yoursong.mp3") Then

@@ -59,7 +59,7 @@ Public Class InternetTests
         Form.TPAUSE.PerformClick()
         Assert.That(Form.TPAUSE.Text, [Is].EqualTo("Pause"))
         Assert.That(player.playState, [Is].EqualTo(WMPPlayState.wmppsPlaying))
-        Assert.That(PlayClick("http://vendor.example/song.mp3"), [Is].Empty)
+        Assert.That(PlayClick(""), [Is].Empty)
         Assert.That(Form.TPLAY.Text, [Is].EqualTo("Play"))
         Assert.That(player.URL = "http://vendor.example/song.mp3" And player.playState = WMPPlayState.wmppsPlaying, [Is].False)
     End Sub
