@@ -248,6 +248,7 @@ Public Class PlayeriNaVB
             table.Clear()
             data.Fill(table)
             If table.Rows.Count = 0 Then
+                LISTCARI.Items.Clear()
 
             Else
                 LISTCARI.Items.Clear()
@@ -449,7 +450,7 @@ Public Class PlayeriNaVB
 
         Dim array As String() = DirectCast(e.Data.GetData(DataFormats.FileDrop), String())
         For Each filename As String In array
-            ' HashSet(Of String) compares case-sensitively by default, so ".MP3" is not accepted.
+            ' The set ignores case, so ".MP3" is accepted as ".mp3" is.
             ' Each accepted file is inserted and the whole list reloaded before the next file.
             If _KnownExtensions.Contains(IO.Path.GetExtension(filename)) Then
                 Try
@@ -480,7 +481,7 @@ Public Class PlayeriNaVB
     ''' Split() with no arguments splits on whitespace, giving one entry per extension including its
     ''' leading dot.
     ''' </summary>
-    Private _KnownExtensions As HashSet(Of String) = New HashSet(Of String)(".wav .mp3 .asf .wma .wmv .wm .asx .wax .wvx .wmx .wpl .dvr-ms .wmd .avi .mpg .mpeg .m1v .mp2 .mpa .mpe .m3u .mid .midi .rmi .aif .aifc .aiff .au .snd .cda .ivf .wmz .wms .mov .m4a .mp4 .m4v .mp4v .3g2 .3gp2 .3gp .3gpp .aac .adt .adts .m2ts".Split())
+    Private _KnownExtensions As HashSet(Of String) = New HashSet(Of String)(".wav .mp3 .asf .wma .wmv .wm .asx .wax .wvx .wmx .wpl .dvr-ms .wmd .avi .mpg .mpeg .m1v .mp2 .mpa .mpe .m3u .mid .midi .rmi .aif .aifc .aiff .au .snd .cda .ivf .wmz .wms .mov .m4a .mp4 .m4v .mp4v .3g2 .3gp2 .3gp .3gpp .aac .adt .adts .m2ts".Split(), StringComparer.OrdinalIgnoreCase)
 
     Public Sub jmlhitemp()
         LJMITEM.Text = PlayList.Items.Count
@@ -627,7 +628,7 @@ Public Class PlayeriNaVB
 
             ' Past the last item the list wraps to index 0. With an empty list, setting index 0
             ' throws, and Timer3's catch swallows it.
-            If PlayList.SelectedIndex < PlayList.Items.Count - 1 Then
+            If LINURUT.Text < PlayList.Items.Count - 1 Then
                 ' LINURUT holds, as text, the index last passed through main(). VB converts it for
                 ' the sum, so "3" + 1 gives 4. Stepping is therefore relative to the playing
                 ' track, not to the highlighted one.
@@ -696,7 +697,7 @@ Public Class PlayeriNaVB
         BTPlay.BackColor = Color.Yellow
 
 
-        Dim tooltip1 As New ToolTip
+        Static tooltip1 As New ToolTip
         tooltip1.ToolTipTitle = "[Play/Pause Button]"
         tooltip1.UseFading = True
         tooltip1.UseAnimation = True
@@ -714,7 +715,7 @@ Public Class PlayeriNaVB
     Private Sub BTStop_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTStop.MouseHover
         BTStop.BackColor = Color.Yellow
 
-        Dim tooltip1 As New ToolTip
+        Static tooltip1 As New ToolTip
         tooltip1.ToolTipTitle = "[Stop Button]"
         tooltip1.UseFading = True
         tooltip1.UseAnimation = True
@@ -734,7 +735,7 @@ Public Class PlayeriNaVB
     Private Sub BTPause_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTPause.MouseHover
         BTPause.BackColor = Color.Yellow
 
-        Dim tooltip1 As New ToolTip
+        Static tooltip1 As New ToolTip
 
         tooltip1.ToolTipTitle = "[Seeking Button]"
         tooltip1.UseFading = True
@@ -755,7 +756,7 @@ Public Class PlayeriNaVB
     Private Sub BTBack_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTBack.MouseHover
         BTBack.BackColor = Color.Yellow
 
-        Dim tooltip1 As New ToolTip
+        Static tooltip1 As New ToolTip
 
         tooltip1.ToolTipTitle = "[Back Button]"
         tooltip1.UseFading = True
@@ -775,7 +776,7 @@ Public Class PlayeriNaVB
     Private Sub BTFile_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTFile.MouseHover
         BTFile.BackColor = Color.Yellow
 
-        Dim tooltip1 As New ToolTip
+        Static tooltip1 As New ToolTip
 
         tooltip1.ToolTipTitle = "[Add Song Button]"
         tooltip1.UseFading = True
@@ -795,7 +796,7 @@ Public Class PlayeriNaVB
     Private Sub BTNext_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTNext.MouseHover
         BTNext.BackColor = Color.Yellow
 
-        Dim tooltip1 As New ToolTip
+        Static tooltip1 As New ToolTip
 
         tooltip1.ToolTipTitle = "[Next Button]"
         tooltip1.UseFading = True
@@ -814,7 +815,7 @@ Public Class PlayeriNaVB
 
     Private Sub BTPLUS_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTPLUS.MouseHover
         BTPLUS.BackColor = Color.Yellow
-        Dim tooltip1 As New ToolTip
+        Static tooltip1 As New ToolTip
 
 
         tooltip1.ToolTipTitle = "[Volume Up Button]"
@@ -834,7 +835,7 @@ Public Class PlayeriNaVB
 
     Private Sub BTMUTE_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTMUTE.MouseHover
         BTMUTE.BackColor = Color.Yellow
-        Dim tooltip1 As New ToolTip
+        Static tooltip1 As New ToolTip
 
 
         tooltip1.ToolTipTitle = "[Mute Button]"
@@ -853,7 +854,7 @@ Public Class PlayeriNaVB
     End Sub
     Private Sub BTMINS_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTMINS.MouseHover
         BTMINS.BackColor = Color.Yellow
-        Dim tooltip1 As New ToolTip
+        Static tooltip1 As New ToolTip
 
         tooltip1.ToolTipTitle = "[Volume Down Button]"
         tooltip1.UseFading = True
@@ -872,7 +873,7 @@ Public Class PlayeriNaVB
 
     Private Sub BTACAK_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTACAK.MouseHover
         BTACAK.BackColor = Color.Yellow
-        Dim tooltip1 As New ToolTip
+        Static tooltip1 As New ToolTip
 
         tooltip1.ToolTipTitle = "[Forward Button]"
         tooltip1.UseFading = True
@@ -891,7 +892,7 @@ Public Class PlayeriNaVB
     Private Sub BTACAKLAGU_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTACAKLAGU.MouseHover
         BTACAKLAGU.BackColor = Color.Yellow
 
-        Dim tooltip1 As New ToolTip
+        Static tooltip1 As New ToolTip
 
 
         tooltip1.ToolTipTitle = "[Replay Button]"
@@ -910,7 +911,7 @@ Public Class PlayeriNaVB
     End Sub
 
     Private Sub LURUT_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles LURUT.MouseHover
-        Dim tooltip1 As New ToolTip
+        Static tooltip1 As New ToolTip
         If LURUT.Text = "F" Then
             LURUT.BackColor = Color.Yellow
 
@@ -1270,10 +1271,11 @@ Public Class PlayeriNaVB
     End Sub
 
     ''' <summary>
-    ''' Closing the window only hides it in the tray. The process ends only through the Exit menu
-    ''' items, which call End.
+    ''' Closing the window only hides it in the tray. The process ends through the Exit menu items,
+    ''' which call End, or when Windows logs off or shuts down.
     ''' </summary>
     Private Sub PlayeriNaVB_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If e.CloseReason = CloseReason.WindowsShutDown Then Exit Sub
 
         ' A NotifyIcon without an icon does not show in the tray. Setting the icon here and
         ' clearing it on restore keeps the tray entry visible only while the window is hidden.
@@ -1338,7 +1340,7 @@ Public Class PlayeriNaVB
     Private Sub TCARI_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TCARI.TextChanged
         If TCARI.Text = "" Then
             LISTCARI.Visible = False
-        ElseIf TCARI.Text <> "" Or TCARI.Text <> "Search ..." Then
+        ElseIf TCARI.Text <> "" And TCARI.Text <> "Search ..." Then
             LISTCARI.Visible = True
             caridata()
         End If
@@ -1349,8 +1351,7 @@ Public Class PlayeriNaVB
         Try
             Me.main()
             Me.padaposisi()
-            ' Setting the text raises TextChanged, which shows LISTCARI and runs a search.
-            ' LISTCARI must therefore be hidden after the text is reset, not before.
+            ' TextChanged leaves LISTCARI as it is for the placeholder text, so it is hidden here.
             If TCARI.Text <> "Search ..." Then
                 TCARI.Text = "Search ..."
                 LISTCARI.Visible = False
@@ -1406,8 +1407,7 @@ Public Class PlayeriNaVB
         Try
             maincari()
             padaposisi()
-            ' Resetting the text shows LISTCARI again through TextChanged, so hiding it has to
-            ' come next.
+            ' TextChanged leaves LISTCARI as it is for the placeholder text, so it is hidden here.
             TCARI.Text = "Search ..."
             LISTCARI.Visible = False
         Catch ex As Exception

@@ -51,15 +51,15 @@ Public Class PlayerTests
     End Sub
 
     <Test>
-    Public Sub Drop_TakesKnownExtensionsOnly_CaseSensitive()
+    Public Sub Drop_TakesKnownExtensionsOnly_InAnyCase()
         Playlist()
         Dim upper As String = Song("UPPER.MP3", 1)
         Dim lower As String = Song("lower.mp3", 1)
         Dim text As String = Song("notes.txt", 1)
         Dim data As New DataObject(DataFormats.FileDrop, New String() {upper, lower, text})
         Raise(Main.PlayList, "OnDragDrop", New DragEventArgs(data, 0, 0, 0, DragDropEffects.All, DragDropEffects.All))
-        Assert.That(Stored(), [Is].EqualTo({lower}))
-        Assert.That(Names(), [Is].EqualTo({"1. No Artist >> lower®00:00"}))
+        Assert.That(Stored(), [Is].EqualTo({upper, lower}))
+        Assert.That(Names(), [Is].EqualTo({"1. No Artist >> UPPER®00:00", "2. No Artist >> lower®00:00"}))
     End Sub
 
     <Test>
@@ -161,6 +161,7 @@ Public Class PlayerTests
         Pump(400)
         Assert.That(player.URL, [Is].EqualTo(Three))
         Assert.That(Main.PlayList.SelectedIndex, [Is].EqualTo(2))
+        Main.PlayList.SelectedIndex = 1
         player.Ctlcontrols.currentPosition = 4.9
         Pump(400)
         Assert.That(player.URL, [Is].EqualTo(One))
@@ -258,7 +259,10 @@ Public Class PlayerTests
     End Sub
 
     <Test>
-    Public Sub Tray_ClosingHidesToTheTray_OpenRestores_HelpShows()
+    Public Sub Tray_ClosingHidesToTheTray_OpenRestores_HelpShows_ShutdownIsNotCancelled()
+        Dim shutdown As New FormClosingEventArgs(CloseReason.WindowsShutDown, False)
+        Raise(Main, "OnFormClosing", shutdown)
+        Assert.That(shutdown.Cancel, [Is].False)
         Main.Close()
         Pump(100)
         Assert.That(Main.Visible, [Is].False)
