@@ -968,13 +968,13 @@ Public Class PlayeriNaVB
     Private Sub BTNext_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTNext.MouseLeave
         BTNext.BackColor = Nothing
     End Sub
-    Private Sub BTKURANG_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTPLUS.MouseLeave
+    Private Sub BTPLUS_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTPLUS.MouseLeave
         BTPLUS.BackColor = Nothing
     End Sub
     Private Sub BTMUTE_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTMUTE.MouseLeave
         BTMUTE.BackColor = Nothing
     End Sub
-    Private Sub BTTAMBAH_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTMINS.MouseLeave
+    Private Sub BTMINS_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTMINS.MouseLeave
         BTMINS.BackColor = Nothing
     End Sub
     Private Sub BTACAK_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTACAK.MouseLeave
@@ -1306,11 +1306,11 @@ Public Class PlayeriNaVB
         e.KeyChar = Chr(0)
     End Sub
 
-    Private Sub CSKIN_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CZWARNA.SelectedIndexChanged
+    Private Sub CZWARNA_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CZWARNA.SelectedIndexChanged
         pilihwarna()
     End Sub
 
-    Private Sub AxWindowsMediaPlayer1_CurrentPlaylistChangeEvent(ByVal sender As System.Object, ByVal e As AxWMPLib._WMPOCXEvents_MediaChangeEvent) Handles AxWindowsMediaPlayer1.MediaChange
+    Private Sub AxWindowsMediaPlayer1_MediaChange(ByVal sender As System.Object, ByVal e As AxWMPLib._WMPOCXEvents_MediaChangeEvent) Handles AxWindowsMediaPlayer1.MediaChange
         Try
 
             LBLDURASI.Text = AxWindowsMediaPlayer1.Ctlcontrols.currentItem.durationString
