@@ -43,7 +43,7 @@ Partial Class PlayeriNaVB
         Me.MuteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PlaylistToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UrutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AcakToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.UlangToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LaguToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BackToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -52,7 +52,7 @@ Partial Class PlayeriNaVB
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
         Me.ToolStripSettings = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator9 = New System.Windows.Forms.ToolStripSeparator()
-        Me.MatikanHangToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
         Me.ExitandOut = New System.Windows.Forms.ToolStripMenuItem()
         Me.Timer2 = New System.Windows.Forms.Timer(Me.components)
@@ -72,8 +72,8 @@ Partial Class PlayeriNaVB
         Me.LedLevelMeter3 = New AudioLibrary.LEDLevelMeter()
         Me.LJMITEM = New System.Windows.Forms.Label()
         Me.LINURUT = New System.Windows.Forms.Label()
-        Me.BTACAK = New System.Windows.Forms.PictureBox()
-        Me.BTACAKLAGU = New System.Windows.Forms.PictureBox()
+        Me.BTURUT = New System.Windows.Forms.PictureBox()
+        Me.BTULANGLAGU = New System.Windows.Forms.PictureBox()
         Me.BTMINS = New System.Windows.Forms.PictureBox()
         Me.BTPLUS = New System.Windows.Forms.PictureBox()
         Me.BTMUTE = New System.Windows.Forms.PictureBox()
@@ -100,8 +100,8 @@ Partial Class PlayeriNaVB
         Me.ContextMenuStrip1.SuspendLayout()
         Me.Contextcombo.SuspendLayout()
         CType(Me.TrackbarVolumeku, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BTACAK, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BTACAKLAGU, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BTURUT, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BTULANGLAGU, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BTMINS, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BTPLUS, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BTMUTE, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -164,7 +164,7 @@ Partial Class PlayeriNaVB
         'ContextMenuStrip1
         '
         Me.ContextMenuStrip1.BackColor = System.Drawing.SystemColors.Control
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TambahLaguToolStripMenuItem, Me.AddFolderStripMenuItem, Me.ToolStripSeparator1, Me.HapusLaguToolStripMenuItem, Me.Striphapusemua, Me.ToolStripSeparator2, Me.VolumeToolStripMenuItem, Me.PlaylistToolStripMenuItem, Me.LaguToolStripMenuItem, Me.ToolStripSeparator3, Me.MainkanDariInternetToolStripMenuItem, Me.ToolStripSeparator4, Me.ToolStripSettings, Me.ToolStripSeparator9, Me.MatikanHangToolStripMenuItem, Me.ToolStripSeparator5, Me.ExitandOut})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TambahLaguToolStripMenuItem, Me.AddFolderStripMenuItem, Me.ToolStripSeparator1, Me.HapusLaguToolStripMenuItem, Me.Striphapusemua, Me.ToolStripSeparator2, Me.VolumeToolStripMenuItem, Me.PlaylistToolStripMenuItem, Me.LaguToolStripMenuItem, Me.ToolStripSeparator3, Me.MainkanDariInternetToolStripMenuItem, Me.ToolStripSeparator4, Me.ToolStripSettings, Me.ToolStripSeparator9, Me.HelpToolStripMenuItem, Me.ToolStripSeparator5, Me.ExitandOut})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(197, 282)
         '
@@ -243,7 +243,7 @@ Partial Class PlayeriNaVB
         '
         'PlaylistToolStripMenuItem
         '
-        Me.PlaylistToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UrutToolStripMenuItem, Me.AcakToolStripMenuItem})
+        Me.PlaylistToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UrutToolStripMenuItem, Me.UlangToolStripMenuItem})
         Me.PlaylistToolStripMenuItem.ForeColor = System.Drawing.SystemColors.ControlText
         Me.PlaylistToolStripMenuItem.Name = "PlaylistToolStripMenuItem"
         Me.PlaylistToolStripMenuItem.Size = New System.Drawing.Size(196, 22)
@@ -256,12 +256,12 @@ Partial Class PlayeriNaVB
         Me.UrutToolStripMenuItem.Size = New System.Drawing.Size(117, 22)
         Me.UrutToolStripMenuItem.Text = "Forward"
         '
-        'AcakToolStripMenuItem
+        'UlangToolStripMenuItem
         '
-        Me.AcakToolStripMenuItem.ForeColor = System.Drawing.SystemColors.HotTrack
-        Me.AcakToolStripMenuItem.Name = "AcakToolStripMenuItem"
-        Me.AcakToolStripMenuItem.Size = New System.Drawing.Size(117, 22)
-        Me.AcakToolStripMenuItem.Text = "Replay"
+        Me.UlangToolStripMenuItem.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.UlangToolStripMenuItem.Name = "UlangToolStripMenuItem"
+        Me.UlangToolStripMenuItem.Size = New System.Drawing.Size(117, 22)
+        Me.UlangToolStripMenuItem.Text = "Replay"
         '
         'LaguToolStripMenuItem
         '
@@ -315,14 +315,14 @@ Partial Class PlayeriNaVB
         Me.ToolStripSeparator9.Name = "ToolStripSeparator9"
         Me.ToolStripSeparator9.Size = New System.Drawing.Size(193, 6)
         '
-        'MatikanHangToolStripMenuItem
+        'HelpToolStripMenuItem
         '
-        Me.MatikanHangToolStripMenuItem.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.MatikanHangToolStripMenuItem.Image = My.Resources.Resources.tools
-        Me.MatikanHangToolStripMenuItem.Name = "MatikanHangToolStripMenuItem"
-        Me.MatikanHangToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.H), System.Windows.Forms.Keys)
-        Me.MatikanHangToolStripMenuItem.Size = New System.Drawing.Size(196, 22)
-        Me.MatikanHangToolStripMenuItem.Text = "Help / About"
+        Me.HelpToolStripMenuItem.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.HelpToolStripMenuItem.Image = My.Resources.Resources.tools
+        Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
+        Me.HelpToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.H), System.Windows.Forms.Keys)
+        Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(196, 22)
+        Me.HelpToolStripMenuItem.Text = "Help / About"
         '
         'ToolStripSeparator5
         '
@@ -536,31 +536,31 @@ Partial Class PlayeriNaVB
         Me.LINURUT.Text = "0"
         Me.LINURUT.Visible = False
         '
-        'BTACAK
+        'BTURUT
         '
-        Me.BTACAK.BackColor = System.Drawing.Color.Transparent
-        Me.BTACAK.BackgroundImage = My.Resources.Resources._loop
-        Me.BTACAK.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.BTACAK.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.BTACAK.Location = New System.Drawing.Point(96, 39)
-        Me.BTACAK.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.BTACAK.Name = "BTACAK"
-        Me.BTACAK.Size = New System.Drawing.Size(24, 24)
-        Me.BTACAK.TabIndex = 44
-        Me.BTACAK.TabStop = False
+        Me.BTURUT.BackColor = System.Drawing.Color.Transparent
+        Me.BTURUT.BackgroundImage = My.Resources.Resources._loop
+        Me.BTURUT.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BTURUT.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BTURUT.Location = New System.Drawing.Point(96, 39)
+        Me.BTURUT.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.BTURUT.Name = "BTURUT"
+        Me.BTURUT.Size = New System.Drawing.Size(24, 24)
+        Me.BTURUT.TabIndex = 44
+        Me.BTURUT.TabStop = False
         '
-        'BTACAKLAGU
+        'BTULANGLAGU
         '
-        Me.BTACAKLAGU.BackColor = System.Drawing.Color.Transparent
-        Me.BTACAKLAGU.BackgroundImage = My.Resources.Resources.reload
-        Me.BTACAKLAGU.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.BTACAKLAGU.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.BTACAKLAGU.Location = New System.Drawing.Point(144, 39)
-        Me.BTACAKLAGU.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.BTACAKLAGU.Name = "BTACAKLAGU"
-        Me.BTACAKLAGU.Size = New System.Drawing.Size(24, 24)
-        Me.BTACAKLAGU.TabIndex = 43
-        Me.BTACAKLAGU.TabStop = False
+        Me.BTULANGLAGU.BackColor = System.Drawing.Color.Transparent
+        Me.BTULANGLAGU.BackgroundImage = My.Resources.Resources.reload
+        Me.BTULANGLAGU.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.BTULANGLAGU.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.BTULANGLAGU.Location = New System.Drawing.Point(144, 39)
+        Me.BTULANGLAGU.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.BTULANGLAGU.Name = "BTULANGLAGU"
+        Me.BTULANGLAGU.Size = New System.Drawing.Size(24, 24)
+        Me.BTULANGLAGU.TabIndex = 43
+        Me.BTULANGLAGU.TabStop = False
         '
         'BTMINS
         '
@@ -811,8 +811,8 @@ Partial Class PlayeriNaVB
         Me.Controls.Add(Me.PCURRENTPOSISI)
         Me.Controls.Add(Me.AxWindowsMediaPlayer1)
         Me.Controls.Add(Me.LURUT)
-        Me.Controls.Add(Me.BTACAK)
-        Me.Controls.Add(Me.BTACAKLAGU)
+        Me.Controls.Add(Me.BTURUT)
+        Me.Controls.Add(Me.BTULANGLAGU)
         Me.Controls.Add(Me.BTMINS)
         Me.Controls.Add(Me.BTPLUS)
         Me.Controls.Add(Me.BTMUTE)
@@ -838,8 +838,8 @@ Partial Class PlayeriNaVB
         Me.ContextMenuStrip1.ResumeLayout(False)
         Me.Contextcombo.ResumeLayout(False)
         CType(Me.TrackbarVolumeku, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BTACAK, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BTACAKLAGU, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BTURUT, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BTULANGLAGU, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BTMINS, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BTPLUS, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BTMUTE, System.ComponentModel.ISupportInitialize).EndInit()
@@ -858,8 +858,8 @@ Partial Class PlayeriNaVB
 
     End Sub
     Friend WithEvents LURUT As System.Windows.Forms.Label
-    Friend WithEvents BTACAK As System.Windows.Forms.PictureBox
-    Friend WithEvents BTACAKLAGU As System.Windows.Forms.PictureBox
+    Friend WithEvents BTURUT As System.Windows.Forms.PictureBox
+    Friend WithEvents BTULANGLAGU As System.Windows.Forms.PictureBox
     Friend WithEvents BTMINS As System.Windows.Forms.PictureBox
     Friend WithEvents BTPLUS As System.Windows.Forms.PictureBox
     Friend WithEvents BTMUTE As System.Windows.Forms.PictureBox
@@ -884,11 +884,11 @@ Partial Class PlayeriNaVB
     Friend WithEvents MuteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PlaylistToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UrutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AcakToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UlangToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LaguToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BackToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MatikanHangToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Timer2 As System.Windows.Forms.Timer
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents MainkanDariInternetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -871,8 +871,8 @@ Public Class PlayeriNaVB
         tooltip1.SetToolTip(BTMINS, "Click here to reduce speaker volume !!")
     End Sub
 
-    Private Sub BTACAK_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTACAK.MouseHover
-        BTACAK.BackColor = Color.Yellow
+    Private Sub BTURUT_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTURUT.MouseHover
+        BTURUT.BackColor = Color.Yellow
         Static tooltip1 As New ToolTip
 
         tooltip1.ToolTipTitle = "[Forward Button]"
@@ -887,10 +887,10 @@ Public Class PlayeriNaVB
         tooltip1.ReshowDelay = 500
 
         ' Set up the ToolTip text for the object.
-        tooltip1.SetToolTip(BTACAK, "Click here to forward your playing song !!")
+        tooltip1.SetToolTip(BTURUT, "Click here to forward your playing song !!")
     End Sub
-    Private Sub BTACAKLAGU_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTACAKLAGU.MouseHover
-        BTACAKLAGU.BackColor = Color.Yellow
+    Private Sub BTULANGLAGU_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTULANGLAGU.MouseHover
+        BTULANGLAGU.BackColor = Color.Yellow
 
         Static tooltip1 As New ToolTip
 
@@ -907,7 +907,7 @@ Public Class PlayeriNaVB
         tooltip1.ReshowDelay = 500
 
         ' Set up the ToolTip text for the object.
-        tooltip1.SetToolTip(BTACAKLAGU, "Click here to replay your current playing song !!")
+        tooltip1.SetToolTip(BTULANGLAGU, "Click here to replay your current playing song !!")
     End Sub
 
     Private Sub LURUT_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles LURUT.MouseHover
@@ -977,11 +977,11 @@ Public Class PlayeriNaVB
     Private Sub BTMINS_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTMINS.MouseLeave
         BTMINS.BackColor = Nothing
     End Sub
-    Private Sub BTACAK_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTACAK.MouseLeave
-        BTACAK.BackColor = Nothing
+    Private Sub BTURUT_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTURUT.MouseLeave
+        BTURUT.BackColor = Nothing
     End Sub
-    Private Sub BTACAKLAGU_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTACAKLAGU.MouseLeave
-        BTACAKLAGU.BackColor = Nothing
+    Private Sub BTULANGLAGU_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTULANGLAGU.MouseLeave
+        BTULANGLAGU.BackColor = Nothing
     End Sub
     Private Sub LURUT_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles LURUT.MouseLeave
         LURUT.BackColor = Nothing
@@ -1051,10 +1051,10 @@ Public Class PlayeriNaVB
 
     End Sub
 
-    Private Sub BTACAK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTACAK.Click
+    Private Sub BTURUT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTURUT.Click
         LURUT.Text = "F"
     End Sub
-    Private Sub BTACAKLAGU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTACAKLAGU.Click
+    Private Sub BTULANGLAGU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTULANGLAGU.Click
         LURUT.Text = "R"
     End Sub
 
@@ -1212,7 +1212,7 @@ Public Class PlayeriNaVB
         LURUT.Text = "F"
     End Sub
 
-    Private Sub AcakToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AcakToolStripMenuItem.Click
+    Private Sub UlangToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UlangToolStripMenuItem.Click
         LURUT.Text = "R"
     End Sub
 
@@ -1238,7 +1238,7 @@ Public Class PlayeriNaVB
         End Try
     End Sub
 
-    Private Sub MatikanHangToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MatikanHangToolStripMenuItem.Click
+    Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem.Click
         FormHelp.Show()
     End Sub
 

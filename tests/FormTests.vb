@@ -102,7 +102,7 @@ Public Class HelpTests
     <Test>
     Public Sub Credits_Scroll_PauseRedWithBalloonOnHover_ResumeOnLeave_ClickOpensTheVendorsPage()
         Main.Show()
-        Main.MatikanHangToolStripMenuItem.PerformClick()
+        Main.HelpToolStripMenuItem.PerformClick()
         Dim help As FormHelp = welveTor.My.MyProject.Forms.FormHelp
         Assert.That(help.ListBox1.Items, Has.Member("Send us feedback to: me@vendor.example"))
         Dim top As Integer = help.Label7.Top

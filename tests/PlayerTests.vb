@@ -146,7 +146,7 @@ Public Class PlayerTests
     <Test>
     Public Sub PlaylistMode_ForwardWrapsToTheFirst_ReplayPlaysTheSameAgain()
         Playlist(One, Two, Three)
-        Main.AcakToolStripMenuItem.PerformClick()
+        Main.UlangToolStripMenuItem.PerformClick()
         Assert.That(Main.LURUT.Text, [Is].EqualTo("R"))
         Play(1)
         Dim player = Main.AxWindowsMediaPlayer1
@@ -155,7 +155,7 @@ Public Class PlayerTests
         Assert.That(player.URL, [Is].EqualTo(Two))
         Assert.That(player.playState, [Is].EqualTo(WMPPlayState.wmppsPlaying))
         Assert.That(player.Ctlcontrols.currentPosition, [Is].LessThan(1))
-        Click(Main.BTACAK)
+        Click(Main.BTURUT)
         Assert.That(Main.LURUT.Text, [Is].EqualTo("F"))
         player.Ctlcontrols.currentPosition = 3.9
         Pump(400)
@@ -166,7 +166,7 @@ Public Class PlayerTests
         Pump(400)
         Assert.That(player.URL, [Is].EqualTo(One))
         Assert.That(Main.PlayList.SelectedIndex, [Is].EqualTo(0))
-        Click(Main.BTACAKLAGU)
+        Click(Main.BTULANGLAGU)
         Assert.That(Main.LURUT.Text, [Is].EqualTo("R"))
         Main.UrutToolStripMenuItem.PerformClick()
         Assert.That(Main.LURUT.Text, [Is].EqualTo("F"))
@@ -242,7 +242,7 @@ Public Class PlayerTests
     <Test>
     Public Sub Tooltips_HighlightOnHover_ClearOnLeave()
         For Each button As Control In {Main.BTPlay, Main.BTStop, Main.BTPause, Main.BTBack, Main.BTFile, Main.BTNext,
-                                       Main.BTPLUS, Main.BTMUTE, Main.BTMINS, Main.BTACAK, Main.BTACAKLAGU}
+                                       Main.BTPLUS, Main.BTMUTE, Main.BTMINS, Main.BTURUT, Main.BTULANGLAGU}
             Raise(button, "OnMouseHover")
             Assert.That(button.BackColor, [Is].EqualTo(Color.Yellow), button.Name)
             Raise(button, "OnMouseLeave")
