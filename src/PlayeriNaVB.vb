@@ -291,12 +291,12 @@ Public Class PlayeriNaVB
         Try
             ' With nothing selected, the DirectCast gives Nothing and reading FullName throws
             ' before any SQL runs.
-            Dim Filefile As String = DirectCast(PlayList.SelectedItem, Mp3Song).FullName
+            Dim path As String = DirectCast(PlayList.SelectedItem, Mp3Song).FullName
             myconnection.close()
             ' The delete matches on path, so every row with that path goes, duplicates included.
             mycmd.CommandText = "delete from tbplaylist where path = ?"
             mycmd.Parameters.Clear()
-            mycmd.Parameters.AddWithValue("@path", Filefile)
+            mycmd.Parameters.AddWithValue("@path", path)
             mycmd.Connection = myconnection.open
             mycmd.ExecuteNonQuery()
             myconnection.close()
@@ -570,19 +570,19 @@ Public Class PlayeriNaVB
         Else
         End If
     End Sub
-    Public Sub judulsdgmainxv()
-            Dim artist As String
-            artist = System.IO.Path.GetFileNameWithoutExtension(New System.IO.FileInfo(DirectCast(PlayList.SelectedItem, Mp3Song).FullName).FullName)
+    Public Sub judulsdgmain()
+            Dim title As String
+            title = System.IO.Path.GetFileNameWithoutExtension(New System.IO.FileInfo(DirectCast(PlayList.SelectedItem, Mp3Song).FullName).FullName)
             ' The trailing " | " is the gap seen when the title wraps around in Timer4_Tick.
-            Text = "" & artist & " | "
+            Text = "" & title & " | "
 
     End Sub
 
 
-    Public Sub judulsdgmainxw()
+    Public Sub judulsdgmaincari()
 
-        Dim artist As String = System.IO.Path.GetFileNameWithoutExtension(New System.IO.FileInfo(DirectCast(Me.LISTCARI.SelectedItem, Mp3Song).FullName).FullName)
-        Text = "" & artist & " | "
+        Dim title As String = System.IO.Path.GetFileNameWithoutExtension(New System.IO.FileInfo(DirectCast(Me.LISTCARI.SelectedItem, Mp3Song).FullName).FullName)
+        Text = "" & title & " | "
     End Sub
 
 
@@ -603,7 +603,7 @@ Public Class PlayeriNaVB
 
             Me.AxWindowsMediaPlayer1.settings.volume = TrackbarVolumeku.Value
             LINURUT.Text = PlayList.SelectedIndex
-            judulsdgmainxv()
+            judulsdgmain()
         Catch ex As Exception
 
             Exit Sub
@@ -615,7 +615,7 @@ Public Class PlayeriNaVB
             Me.padaposisi()
             Timer2.Start()
             Me.AxWindowsMediaPlayer1.URL = DirectCast(Me.LISTCARI.SelectedItem, Mp3Song).FullName
-            judulsdgmainxw()
+            judulsdgmaincari()
         Catch ex As Exception
 
         End Try
