@@ -138,17 +138,17 @@ Public Class PlayeriNaVB
 
                         ' Encoding.Default is the system ANSI code page, so non-ASCII tag text
                         ' decodes according to the machine's locale.
-                        If System.Text.Encoding.[Default].GetString(ID3Identifier).ToUpper().Equals("TAG") Then
+                        If System.Text.Encoding.Default.GetString(ID3Identifier).ToUpper().Equals("TAG") Then
 
                             ' New Byte(30) gives 31 elements because VB takes the upper bound.
                             ' Only 30 are read, so the last byte stays 0. Mp3Song.Name trims NUL
                             ' and space padding off these fixed-width fields.
                             Dim SongName As Byte() = New Byte(30) {}
                             mp3file.Read(SongName, 0, 30)
-                            Dim Title As [String] = System.Text.Encoding.[Default].GetString(SongName)
+                            Dim Title As String = System.Text.Encoding.Default.GetString(SongName)
                             Dim ArtistName As Byte() = New Byte(30) {}
                             mp3file.Read(ArtistName, 0, 30)
-                            Dim Artist As [String] = System.Text.Encoding.[Default].GetString(ArtistName)
+                            Dim Artist As String = System.Text.Encoding.Default.GetString(ArtistName)
                             Dim Songmp3 As New Mp3Song
                             ' newMedia reads the duration without changing what the player has
                             ' loaded.
@@ -174,7 +174,6 @@ Public Class PlayeriNaVB
                             PlayList.DisplayMember = "Name"
                         Else
 
-                            Dim file As New System.IO.FileInfo(path)
                             Dim Songmp3 As New Mp3Song
                             Dim durasimp3 As String = AxWindowsMediaPlayer1.newMedia(path).durationString
 
@@ -182,7 +181,7 @@ Public Class PlayeriNaVB
 
                                 Songmp3.FullName = path
                                 Songmp3.Artist = i & ". No Artist"
-                                Songmp3.SongName = System.IO.Path.GetFileNameWithoutExtension(file.FullName)
+                                Songmp3.SongName = System.IO.Path.GetFileNameWithoutExtension(path)
                                 Songmp3.Panjang = "®" & durasimp3
 
 
@@ -196,13 +195,12 @@ Public Class PlayeriNaVB
 
                         mp3file.Close()
                     Else
-                        Dim file As New System.IO.FileInfo(path)
                         Dim Songmp3 As New Mp3Song
                         Dim durasimp3 As String = AxWindowsMediaPlayer1.newMedia(path).durationString
                         For i As Integer = 1 To PlayList.Items.Count + 1
                             Songmp3.FullName = path
                             Songmp3.Artist = i & ". No Artist"
-                            Songmp3.SongName = System.IO.Path.GetFileNameWithoutExtension(file.FullName)
+                            Songmp3.SongName = System.IO.Path.GetFileNameWithoutExtension(path)
                             Songmp3.Panjang = "®" & durasimp3
                         Next
                         PlayList.DrawMode = DrawMode.OwnerDrawFixed
@@ -245,7 +243,6 @@ Public Class PlayeriNaVB
             ' included. A % or _ typed by the user acts as a wildcard too.
             data.SelectCommand.Parameters.AddWithValue("@path", "%" & TCARI.Text & "%")
             Dim table As New DataTable
-            table.Clear()
             data.Fill(table)
             If table.Rows.Count = 0 Then
                 LISTCARI.Items.Clear()
@@ -260,10 +257,9 @@ Public Class PlayeriNaVB
                     Dim path As String = objdatareader("path").ToString()
 
 
-                    Dim file As New System.IO.FileInfo(path)
                     Dim Songmp3 As New Mp3Song
                     Songmp3.FullName = path
-                    Songmp3.SongName = System.IO.Path.GetFileNameWithoutExtension(file.FullName)
+                    Songmp3.SongName = System.IO.Path.GetFileNameWithoutExtension(path)
                     ' Artist is set to "" so that Name can trim it. Panjang stays Nothing, so
                     ' these entries carry no duration marker.
                     Songmp3.Artist = ""
@@ -346,7 +342,6 @@ Public Class PlayeriNaVB
                 ' Rows already inserted stay, but the list is not reloaded.
                 For Each filea In folder.GetFiles("*.mp3*", System.IO.SearchOption.AllDirectories)
                     myconnection.close()
-                    folder.GetFiles("*.mp3*", System.IO.SearchOption.AllDirectories).ToString()
                     PlayList.ValueMember = "FullName"
                     PlayList.DisplayMember = "Name"
 
@@ -361,7 +356,6 @@ Public Class PlayeriNaVB
 
                 For Each fileb In folder.GetFiles("*.wav*", System.IO.SearchOption.AllDirectories)
                     myconnection.close()
-                    folder.GetFiles("*.wav*", System.IO.SearchOption.AllDirectories).ToString()
                     PlayList.ValueMember = "FullName"
                     PlayList.DisplayMember = "Name"
 
@@ -376,7 +370,6 @@ Public Class PlayeriNaVB
 
                 For Each fileb In folder.GetFiles("*.wmv*", System.IO.SearchOption.AllDirectories)
                     myconnection.close()
-                    folder.GetFiles("*.wmv*", System.IO.SearchOption.AllDirectories).ToString()
                     PlayList.ValueMember = "FullName"
                     PlayList.DisplayMember = "Name"
 
@@ -392,7 +385,6 @@ Public Class PlayeriNaVB
 
                 For Each fileb In folder.GetFiles("*.mp4*", System.IO.SearchOption.AllDirectories)
                     myconnection.close()
-                    folder.GetFiles("*.mp4*", System.IO.SearchOption.AllDirectories).ToString()
                     PlayList.ValueMember = "FullName"
                     PlayList.DisplayMember = "Name"
 
@@ -407,7 +399,6 @@ Public Class PlayeriNaVB
 
                 For Each fileb In folder.GetFiles("*.3gp*", System.IO.SearchOption.AllDirectories)
                     myconnection.close()
-                    folder.GetFiles("*.3gp*", System.IO.SearchOption.AllDirectories).ToString()
                     PlayList.ValueMember = "FullName"
                     PlayList.DisplayMember = "Name"
 
@@ -422,7 +413,6 @@ Public Class PlayeriNaVB
 
                 For Each fileb In folder.GetFiles("*.avi*", System.IO.SearchOption.AllDirectories)
                     myconnection.close()
-                    folder.GetFiles("*.avi*", System.IO.SearchOption.AllDirectories).ToString()
                     PlayList.ValueMember = "FullName"
                     PlayList.DisplayMember = "Name"
 
@@ -572,17 +562,17 @@ Public Class PlayeriNaVB
     End Sub
     Public Sub judulsdgmain()
             Dim title As String
-            title = System.IO.Path.GetFileNameWithoutExtension(New System.IO.FileInfo(DirectCast(PlayList.SelectedItem, Mp3Song).FullName).FullName)
+            title = System.IO.Path.GetFileNameWithoutExtension(DirectCast(PlayList.SelectedItem, Mp3Song).FullName)
             ' The trailing " | " is the gap seen when the title wraps around in Timer4_Tick.
-            Text = "" & title & " | "
+            Text = title & " | "
 
     End Sub
 
 
     Public Sub judulsdgmaincari()
 
-        Dim title As String = System.IO.Path.GetFileNameWithoutExtension(New System.IO.FileInfo(DirectCast(Me.LISTCARI.SelectedItem, Mp3Song).FullName).FullName)
-        Text = "" & title & " | "
+        Dim title As String = System.IO.Path.GetFileNameWithoutExtension(DirectCast(Me.LISTCARI.SelectedItem, Mp3Song).FullName)
+        Text = title & " | "
     End Sub
 
 
@@ -1293,7 +1283,7 @@ Public Class PlayeriNaVB
             myconnection.close()
             ' CZWARNA's Text is bound to the COMBOTXT setting on property change. Writing the
             ' computer name here therefore also stores it in that setting.
-            CZWARNA.Text = My.Computer.Name.ToString
+            CZWARNA.Text = My.Computer.Name
             mainled()
         Catch ex As Exception
             myconnection.close()
@@ -1302,8 +1292,8 @@ Public Class PlayeriNaVB
 
 
     Private Sub CZWARNA_KeyPress(sender As Object, e As KeyPressEventArgs) Handles CZWARNA.KeyPress
-        ' Replacing every typed character with Chr(0) keeps keyboard input out of the box.
-        e.KeyChar = Chr(0)
+        ' Replacing every typed character with ControlChars.NullChar keeps keyboard input out of the box.
+        e.KeyChar = ControlChars.NullChar
     End Sub
 
     Private Sub CZWARNA_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CZWARNA.SelectedIndexChanged
@@ -1389,7 +1379,7 @@ Public Class PlayeriNaVB
         Try
 
 
-            If e.KeyChar = Chr(13) Then
+            If e.KeyChar = ControlChars.Cr Then
                 Me.main()
                 Me.padaposisi()
                 If TCARI.Text <> "Search ..." Then
@@ -1419,7 +1409,7 @@ Public Class PlayeriNaVB
 
     Private Sub LISTCARI_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles LISTCARI.KeyPress
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             ' This raises TextChanged before maincari reads the selection; LISTCARI is hidden only
             ' at the end.
             TCARI.Text = "Search ..."
@@ -1635,8 +1625,8 @@ Public Class PlayeriNaVB
             Get
                 Dim removeChars As Char() =
                 {
-                 Convert.ToChar(&H20),
-                 Convert.ToChar(&H0)
+                 " "c,
+                 ControlChars.NullChar
                 }
                 _artist = _artist.Trim(removeChars)
                 _songName = _songName.TrimEnd(removeChars)

@@ -5,7 +5,7 @@ Namespace accessdata
 ''' </summary>
 Public Class koneksidata
 
-    Dim conect As New OleDbConnection("Provider = Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath.ToString & "\lgz.mdb;")
+    Dim conect As New OleDbConnection("Provider = Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\lgz.mdb;")
     Function open() As OleDbConnection
         conect.Open()
         open = conect
