@@ -1456,33 +1456,33 @@ Public Class PlayeriNaVB
                         ' pieces are drawn.
                         If DirectCast(PlayList.Items(e.Index), Mp3Song).Name.ToString.Contains("®") Then
                             If (e.State And DrawItemState.Selected) <> 0 Then
-                                Dim temp() As String = DirectCast(PlayList.Items(e.Index), Mp3Song).Name.ToString.Split("®")
+                                Dim parts() As String = DirectCast(PlayList.Items(e.Index), Mp3Song).Name.ToString.Split("®")
                                 ' A selected row draws its left text in white across the full
                                 ' width, over the highlight from DrawBackground. Unselected rows
                                 ' use lime and half the width.
-                                .DrawString(temp(0),
+                                .DrawString(parts(0),
                                             e.Font, Brushes.White,
                                             New Rectangle(0, e.Bounds.Y,
-                                                          e.Bounds.Width \ 1, e.Bounds.Height),
+                                                          e.Bounds.Width, e.Bounds.Height),
                                                           drawFormat)
                                 ' The same StringFormat is reused for both strings. The switch to
                                 ' Far alignment therefore has to come after the first string; it
                                 ' puts the duration flush right in the right half.
                                 drawFormat.Alignment = StringAlignment.Far
-                                .DrawString(temp(1),
+                                .DrawString(parts(1),
                                             e.Font, Brushes.White,
                                             New Rectangle(e.Bounds.Width \ 2, e.Bounds.Y,
                                                           e.Bounds.Width \ 2, e.Bounds.Height),
                                                           drawFormat)
                             Else
 
-                                Dim songms() As String = DirectCast(PlayList.Items(e.Index), Mp3Song).Name.ToString.Split("®")
-                                .DrawString(songms(0),
+                                Dim parts() As String = DirectCast(PlayList.Items(e.Index), Mp3Song).Name.ToString.Split("®")
+                                .DrawString(parts(0),
                                             e.Font, drawbrushku, New Rectangle(0, e.Bounds.Y,
                                                           e.Bounds.Width \ 2, e.Bounds.Height),
                                                           drawFormat)
                                 drawFormat.Alignment = StringAlignment.Far
-                                .DrawString(songms(1),
+                                .DrawString(parts(1),
                                             e.Font, drawbrushku, New Rectangle(e.Bounds.Width \ 2, e.Bounds.Y,
                                                           e.Bounds.Width \ 2, e.Bounds.Height),
                                                           drawFormat)
